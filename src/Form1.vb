@@ -19,9 +19,14 @@ Partial Public Class Form1
     Private Sub btnWho_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWho.Click
         Dim intBob, intJim As Integer
 
-        ' CInt throws on empty or non-numeric text and rounds halves to even, so 2.5 becomes 2.
-        intBob = CInt(txtBob.Text)
-        intJim = CInt(txtJim.Text)
+        ' CInt throws on empty or non-numeric text, so ask for numbers; it rounds halves to even, so 2.5 becomes 2.
+        Try
+            intBob = CInt(txtBob.Text)
+            intJim = CInt(txtJim.Text)
+        Catch ex As InvalidCastException
+            txtOut.AppendText("Please type Bob's and Jim's ages as numbers." & ControlChars.NewLine)
+            Return
+        End Try
 
         ' Text is appended, not replaced; only entering an age box clears it.
         txtOut.AppendText("Oldies are goodies." & ControlChars.NewLine)

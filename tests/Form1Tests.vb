@@ -55,10 +55,10 @@ Public Class Form1Tests
     <Theory>
     <InlineData("", "25")>
     <InlineData("40", "forty")>
-    Public Sub ABadAgeThrowsBeforeAnyLineIsWritten(ByVal bob As String, ByVal jim As String)
+    Public Sub ABadAgeAsksForNumbersInsteadOfTheLines(ByVal bob As String, ByVal jim As String)
         Using form = Shown(bob, jim)
-            Assert.Throws(Of InvalidCastException)(Sub() form.btnWho.PerformClick())
-            Assert.Equal("", form.txtOut.Text)
+            form.btnWho.PerformClick()
+            Assert.Equal("Please type Bob's and Jim's ages as numbers." & vbCrLf, form.txtOut.Text)
         End Using
     End Sub
 End Class
